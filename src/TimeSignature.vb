@@ -17,7 +17,7 @@ Public Class TimeSignature
     End Sub
 
     Private Sub ButtonTS2_2_Click(sender As Object, e As EventArgs) Handles ButtonTS2_2.Click
-
+        Main.RTBox.Text += printCode(&H17) + printCode(&H28) + printCode(&HA)
     End Sub
 
     Private Sub ButtonTSCbarre_Click(sender As Object, e As EventArgs) Handles ButtonTSCbarre.Click
