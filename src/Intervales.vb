@@ -9,33 +9,33 @@ Public Class Intervales
     End Sub
 
     Private Sub ButtonInterSeconde_Click(sender As Object, e As EventArgs) Handles ButtonInterSeconde.Click
-        ' Each handler adds its sign at the end of the editor's text, not at the caret, by
-        ' reassigning the whole Text.
-        Main.RTBox.Text += printCode(&H12)
+        ' Each handler puts its sign at the editor's caret, in place of the selection, and leaves
+        ' the rest of the text as it is.
+        Main.RTBox.SelectedText = printCode(&H12)
     End Sub
 
     Private Sub ButtonInterTierce_Click(sender As Object, e As EventArgs) Handles ButtonInterTierce.Click
-        Main.RTBox.Text += printCode(&H13)
+        Main.RTBox.SelectedText = printCode(&H13)
     End Sub
 
     Private Sub ButtonInterQuarte_Click(sender As Object, e As EventArgs) Handles ButtonInterQuarte.Click
-        Main.RTBox.Text += printCode(&H17)
+        Main.RTBox.SelectedText = printCode(&H17)
     End Sub
 
     Private Sub ButtonInterQuinte_Click(sender As Object, e As EventArgs) Handles ButtonInterQuinte.Click
-        Main.RTBox.Text += printCode(&H6)
+        Main.RTBox.SelectedText = printCode(&H6)
     End Sub
 
     Private Sub ButtonInterSixte_Click(sender As Object, e As EventArgs) Handles ButtonInterSixte.Click
-        Main.RTBox.Text += printCode(&H7)
+        Main.RTBox.SelectedText = printCode(&H7)
     End Sub
 
     Private Sub ButtonInterSepteme_Click(sender As Object, e As EventArgs) Handles ButtonInterSepteme.Click
-        Main.RTBox.Text += printCode(&HC)
+        Main.RTBox.SelectedText = printCode(&HC)
     End Sub
 
     Private Sub ButtonInterOctave_Click(sender As Object, e As EventArgs) Handles ButtonInterOctave.Click
-        Main.RTBox.Text += printCode(&H3)
+        Main.RTBox.SelectedText = printCode(&H3)
     End Sub
 
 End Class

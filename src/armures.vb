@@ -5,38 +5,38 @@ Public Class armures
     End Sub
 
     Private Sub Button_1diese_Click(sender As Object, e As EventArgs) Handles Button_1diese.Click
-        ' Reassigning Text always appends at the end of the editor, not at the caret.
-        Main.RTBox.Text += printCode(49)                                    ' Ligne Braille
+        ' Puts the sign at the editor's caret, in place of the selection.
+        Main.RTBox.SelectedText = printCode(49)                                    ' Ligne Braille
     End Sub
 
     Private Sub Button_2dieses_Click(sender As Object, e As EventArgs) Handles Button_2dieses.Click
-        Main.RTBox.Text += printCode(49) + printCode(49)                    ' Ligne Braille
+        Main.RTBox.SelectedText = printCode(49) + printCode(49)                    ' Ligne Braille
     End Sub
 
     Private Sub Button_3dieses_Click(sender As Object, e As EventArgs) Handles Button_3dieses.Click
-        Main.RTBox.Text += printCode(49) + printCode(49) + printCode(49)    ' Ligne Braille
+        Main.RTBox.SelectedText = printCode(49) + printCode(49) + printCode(49)    ' Ligne Braille
     End Sub
 
     Private Sub Button_4dieses_Click(sender As Object, e As EventArgs) Handles Button_4dieses.Click
         ' Four sharps are not four repeated 49 codes; this three-code form ending in the sharp
         ' code is used instead.
-        Main.RTBox.Text += printCode(23) + printCode(52) + printCode(49)
+        Main.RTBox.SelectedText = printCode(23) + printCode(52) + printCode(49)
     End Sub
 
     Private Sub Button_1bemol_Click(sender As Object, e As EventArgs) Handles Button_1bemol.Click
-        Main.RTBox.Text += printCode(41)                                    ' Ligne Braille
+        Main.RTBox.SelectedText = printCode(41)                                    ' Ligne Braille
     End Sub
 
     Private Sub Button_2bemols_Click(sender As Object, e As EventArgs) Handles Button_2bemols.Click
-        Main.RTBox.Text += printCode(41) + printCode(41)                    ' Ligne Braille
+        Main.RTBox.SelectedText = printCode(41) + printCode(41)                    ' Ligne Braille
     End Sub
 
     Private Sub Button_3bemols_Click(sender As Object, e As EventArgs) Handles Button_3bemols.Click
-        Main.RTBox.Text += printCode(41) + printCode(41) + printCode(41)    ' Ligne Braille
+        Main.RTBox.SelectedText = printCode(41) + printCode(41) + printCode(41)    ' Ligne Braille
     End Sub
 
     Private Sub Button_4bemols_Click(sender As Object, e As EventArgs) Handles Button_4bemols.Click
         ' Same four-sign form as the sharps, ending in the flat code 41.
-        Main.RTBox.Text += printCode(23) + printCode(52) + printCode(41)
+        Main.RTBox.SelectedText = printCode(23) + printCode(52) + printCode(41)
     End Sub
 End Class

@@ -10,10 +10,10 @@ Public Class PalettesTests
     Private ReadOnly main As Global.MusiBraille.Main = Global.MusiBraille.My.Forms.Main
 
     ' Opens a palette by its menu item, runs the clicks on a text that already holds "ab" with the
-    ' caret at the start, closes the palette by its menu item again and returns the text.
+    ' caret between the two letters, closes the palette by its menu item again and returns the text.
     Private Function Saisir(item As ToolStripMenuItem, cliquer As Action) As String
         main.RTBox.Text = "ab"
-        main.RTBox.SelectionStart = 0
+        main.RTBox.Select(1, 0)
         item.PerformClick()
         Try
             cliquer()
@@ -49,7 +49,7 @@ Public Class PalettesTests
     End Sub
 
     <Fact>
-    Public Sub Accents_AjouteSesCellulesALaFin()
+    Public Sub Accents_InsereSesCellulesAuCurseur()
         Dim texte = Saisir(main.Menu_Accents,
             Sub()
                 With Global.MusiBraille.My.Forms.Accents
@@ -59,11 +59,11 @@ Public Class PalettesTests
                     .Button_virgule.PerformClick()
                 End With
             End Sub)
-        Assert.Equal("ab⠦⠠⠦⠣⠇⠜⠂", texte)
+        Assert.Equal("a⠦⠠⠦⠣⠇⠜⠂b", texte)
     End Sub
 
     <Fact>
-    Public Sub Intervales_AjouteSesCellulesALaFin()
+    Public Sub Intervales_InsereSesCellulesAuCurseur()
         Dim texte = Saisir(main.Menu_Intervales,
             Sub()
                 With Global.MusiBraille.My.Forms.Intervales
@@ -72,11 +72,11 @@ Public Class PalettesTests
                     .ButtonInterOctave.PerformClick()
                 End With
             End Sub)
-        Assert.Equal("ab⠌⠔⠤", texte)
+        Assert.Equal("a⠌⠔⠤b", texte)
     End Sub
 
     <Fact>
-    Public Sub Orgue_AjouteSesCellulesALaFin()
+    Public Sub Orgue_InsereSesCellulesAuCurseur()
         Dim texte = Saisir(main.Menu_Orgue,
             Sub()
                 With Global.MusiBraille.My.Forms.Orgue
@@ -85,11 +85,11 @@ Public Class PalettesTests
                     .Button_croiseDevant.PerformClick()
                 End With
             End Sub)
-        Assert.Equal("ab⠁⠇⠈⠅", texte)
+        Assert.Equal("a⠁⠇⠈⠅b", texte)
     End Sub
 
     <Fact>
-    Public Sub SignatureTemps_AjouteSesCellulesALaFin()
+    Public Sub SignatureTemps_InsereSesCellulesAuCurseur()
         Dim texte = Saisir(main.Menu_TimeSignature,
             Sub()
                 With Global.MusiBraille.My.Forms.TimeSignature
@@ -98,18 +98,24 @@ Public Class PalettesTests
                     .ButtonTS2_2.PerformClick()
                 End With
             End Sub)
-        Assert.Equal("ab⠼⠙⠲⠨⠉⠼⠃⠆", texte)
+        Assert.Equal("a⠼⠙⠲⠨⠉⠼⠃⠆b", texte)
     End Sub
 
     <Fact>
-    Public Sub Armures_AjouteSesCellulesALaFin()
+    Public Sub Armures_InsereSesCellulesAuCurseur()
         Dim texte = Saisir(main.Menu_Armures,
             Sub()
+                ' "a" in bold: the clicks keep the text's formatting.
+                main.RTBox.Select(0, 1)
+                main.RTBox.SelectionFont = New System.Drawing.Font(main.RTBox.Font, System.Drawing.FontStyle.Bold)
+                main.RTBox.Select(1, 0)
                 With Global.MusiBraille.My.Forms.armures
                     .Button_1diese.PerformClick()
                     .Button_4bemols.PerformClick()
                 End With
             End Sub)
-        Assert.Equal("ab⠩⠼⠙⠣", texte)
+        Assert.Equal("a⠩⠼⠙⠣b", texte)
+        main.RTBox.Select(0, 1)
+        Assert.True(main.RTBox.SelectionFont.Bold)
     End Sub
 End Class
